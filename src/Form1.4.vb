@@ -213,7 +213,7 @@ Partial Public Class Form1
                 ' Only the first character of the chosen path is tested. A path starting with A
                 ' (drive A:) gets the hard-drive message, and every other load failure gets the
                 ' file-type message.
-                strTemp = Left(strTemp, 1)
+                strTemp = Microsoft.VisualBasic.Left(strTemp, 1)
                 If UCase(strTemp) = "A" Then
                     Call MsgBox("Error opening File. Only select files" & _
                     NL & "that are located on your hard drive. ", MsgBoxStyle.Exclamation, _
@@ -272,7 +272,7 @@ Partial Public Class Form1
                 CardForm.pic_CustomTemp.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
             Catch
                 strTemp = OpenFileDialog1.FileName
-                strTemp = Left(strTemp, 1)
+                strTemp = Microsoft.VisualBasic.Left(strTemp, 1)
                 If UCase(strTemp) = "A" Then
                     Call MsgBox("Error opening File. Only select files" & _
                     NL & "that are located on your hard drive. ", MsgBoxStyle.Exclamation, _

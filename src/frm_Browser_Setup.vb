@@ -13,10 +13,10 @@ Public Class frm_Browser_Setup
             ' the middle 10.
             I = Len(strTemp)
             'Verify that they entered a valid path to the browser
-            strTemp1 = Right(strTemp, 5)
+            strTemp1 = Microsoft.VisualBasic.Right(strTemp, 5)
             ' Takes the four characters before the last one, so the target must end in a closing
             ' quote: "C:\x\a.exe" with its quotes gives .exe.
-            strTemp1 = Left(strTemp1, 4)
+            strTemp1 = Microsoft.VisualBasic.Left(strTemp1, 4)
             ' Lowercased first, so a target ending in .EXE also passes.
             If LCase(strTemp1) <> ".exe" Then
                 MsgBox("The Target information entered appears to be incorrect. " & NL & " " & NL & "The following example is the path to Internet Explorer: " & NL & """C:\Program Files\Internet Explorer\iexplore.exe"" " & NL & "Your Target information should look similar to this. " & NL & " " & NL & "Please double check your information and try again. ", vbOKOnly, "Browser Setup Alert")
