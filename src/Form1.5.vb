@@ -161,15 +161,16 @@ Partial Public Class Form1
                     Pk23 = False                    ' Gets rid of the water when you click
                 End If
                 ' UnderUpCard is a dash-separated list with the newest entry first and a trailing
-                ' dash. The first push takes C23 and later pushes take cTemp. With C23 "A" the
-                ' first click gives "A-", and a later click with cTemp "B" gives "B-A-".
-                If UnderUpCard = "" Then            ' Below...ensures starting number is not 00 or -A
+                ' dash. The up card showing is pushed: C23 until a card has been turned or brought
+                ' back, then UpCardValue. With C23 "A" the first click gives "A-", and a later
+                ' click with UpCardValue "B" gives "B-A-".
+                If UpCardValue = "" Then            ' Below...ensures starting number is not 00 or -A
                     UnderUpCard = C23 & "-" & UnderUpCard
                 Else
-                    UnderUpCard = cTemp & "-" & UnderUpCard
+                    UnderUpCard = UpCardValue & "-" & UnderUpCard
                 End If
-                ' UnderUpCard is updated before this call, so it stores the values C23 or cTemp
-                ' held before the new up card was turned.
+                ' UnderUpCard is updated before this call, so it stores the up card that was showing
+                ' before the new up card was turned.
                 Call TurnOverNewUpCard()
                 ' This is set before CkIfGameIsOver runs, so whatever that routine leaves in
                 ' LastAction is the final value for this click.
