@@ -20,6 +20,7 @@ Public Module Game
     End Class
 
     Public RunFolder As String
+    Private Declare Function symlink Lib "libc" (target As String, link As String) As Integer
     ''' <summary>Every dialog seen since the program was started, in the order it opened.</summary>
     Public Shown As New List(Of Dialog)
     ''' <summary>Prints each dialog as it opens (for the child run, which ends the process itself).</summary>
@@ -39,11 +40,16 @@ Public Module Game
             Next
         Next
         Directory.CreateDirectory(Path.Combine(dir, "C:", "Program Files", "xTempFiles"))
+        ' Mono maps the program's backslash paths when it opens a file, not in File.Exists: the markers
+        ' are kept under the names the program spells, and links lead its writes there, as in start.sh.
+        For Each n In {"001", "002"}
+            symlink("../../../C:\Program Files\xTempFiles\MS-VT-" & n & ".DAT", Path.Combine(dir, "C:", "Program Files", "xTempFiles", "MS-VT-" & n & ".DAT"))
+        Next
         Return dir
     End Function
 
     Public Function Marker(name As String) As String
-        Return Path.Combine(RunFolder, "C:", "Program Files", "xTempFiles", name)
+        Return Path.Combine(RunFolder, "C:\Program Files\xTempFiles\" & name)
     End Function
 
     ''' <summary>
@@ -140,6 +146,7 @@ Public Module Game
     ''' </summary>
     Public Function During(action As Action, ParamArray answers() As Action(Of Form)) As List(Of Dialog)
         Dim first = Shown.Count
+        answerer.Start()
         handlers.Clear()
         For Each a In answers
             handlers.Enqueue(a)
@@ -190,6 +197,27 @@ Public Module Game
 
     Public Sub SetSlot(name As String, value As Object)
         GetType(mod_Main).GetField(name).SetValue(Nothing, value)
+    End Sub
+
+    ''' <summary>Lays out the pyramid: every slot 1 to 23 empty but those given as slot, value pairs.</summary>
+    Public Sub Lay(ParamArray slotValues() As Integer)
+        For n = 1 To 23
+            SetSlot("v" & n.ToString("00"), 0)
+        Next
+        For i = 0 To slotValues.Length - 1 Step 2
+            SetSlot("v" & slotValues(i).ToString("00"), slotValues(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>The card picture of a slot on the main window.</summary>
+    Public Function Card(n As Integer) As PictureBox
+        Return CType(MainForm.Controls("pic_Card_" & n.ToString("00")), PictureBox)
+    End Function
+
+    ''' <summary>Waits until the deal or the turned card has come to rest.</summary>
+    Public Sub Settle()
+        Pump(Function() Not MainForm.timer_Initial_FlipDeck.Enabled AndAlso Not MainForm.timer_Initial_SlideCard.Enabled AndAlso
+                        Not MainForm.timer_Other_SlideCards.Enabled)
     End Sub
 
 End Module
