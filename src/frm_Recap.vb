@@ -32,7 +32,7 @@ Public Class frm_Recap
         'Add text to labels/buttons/listboxes here
         '===============================
         lbl_ElapsedTime.Text = grElapsedTime
-        lbl_CardNum.Text = CStr(CdOff)
+        lbl_CardNum.Text = CStr(grNumCardsRemoved)
         ' The "0,000" pattern always shows at least four digits, so 42 displays as "0,042".
         lbl_Num_CardsRemoved.Text = Format$(grPointsCardsRemoved, "0,000")
         lbl_DeckNum.Text = CStr(grNumDeckCards)
