@@ -6,8 +6,8 @@ Public Class ExitTests
     Public Sub EachSoundOfTheDealAndTheExitIsReported()
         Dim folder = NewRunFolder()
         Dim output = ChildRun.Run(folder)
-        Dim sounds = output.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.Contains("/WAV/")).ToList()
-        Assert.Equal({"flipcard.wav", "slidecard.wav", "harp.wav"}, sounds.Select(Function(l) Path.GetFileName(l.Trim())))
+        Dim sounds = output.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(line) line.Contains("/WAV/")).ToList()
+        Assert.Equal({"flipcard.wav", "slidecard.wav", "harp.wav"}, sounds.Select(Function(line) Path.GetFileName(line.Trim())))
     End Sub
 
 

@@ -27,6 +27,7 @@ Public Module Game
     Public Echo As Boolean
     Private ReadOnly handlers As New Queue(Of Action(Of Form))
     Private ReadOnly seen As New HashSet(Of Form)
+    Private handlerFailure As Exception
     Private WithEvents answerer As New Timer With {.Interval = 20}
     Private initial As Dictionary(Of FieldInfo, Object)
 
@@ -136,7 +137,15 @@ Public Module Game
             If Echo Then Console.WriteLine("DIALOG|" & s.Title & "|" & s.Text)
             Dim handler = If(handlers.Count > 0, handlers.Dequeue(), Sub(d As Form) Reply(d, DialogResult.OK))
             ' Run from the dialog's own message loop, so a dialog the handler opens is answered too.
-            f.BeginInvoke(handler, f)
+            f.BeginInvoke(New Action(
+                Sub()
+                    Try
+                        handler(f)
+                    Catch ex As Exception
+                        handlerFailure = ex
+                        Reply(f, DialogResult.Cancel)
+                    End Try
+                End Sub))
         Next
     End Sub
 
@@ -151,8 +160,11 @@ Public Module Game
         For Each a In answers
             handlers.Enqueue(a)
         Next
+        handlerFailure = Nothing
+        seen.RemoveWhere(Function(f) Not f.Visible)
         action()
         handlers.Clear()
+        If handlerFailure IsNot Nothing Then ExceptionDispatchInfo.Capture(handlerFailure).Throw()
         Return Shown.Skip(first).ToList()
     End Function
 
@@ -171,6 +183,19 @@ Public Module Game
         Return Sub(f)
                    f.Controls.OfType(Of TextBox)().Single().Text = text
                    f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Types a file's path into the program's open-file dialog and presses Open.</summary>
+    Public Function Choosing(file As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim part = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(MainForm.OpenFileDialog1)
+                   ' Mono's file dialog lists its folder on another thread: pressing Open before that
+                   ' is done can hang it.
+                   Dim listed = DateTime.Now.AddMilliseconds(500)
+                   Pump(Function() DateTime.Now > listed)
+                   CType(part("fileNameComboBox"), ComboBox).Text = file
+                   CType(part("openSaveButton"), Button).PerformClick()
                End Sub
     End Function
 
@@ -204,8 +229,8 @@ Public Module Game
         For n = 1 To 23
             SetSlot("v" & n.ToString("00"), 0)
         Next
-        For i = 0 To slotValues.Length - 1 Step 2
-            SetSlot("v" & slotValues(i).ToString("00"), slotValues(i + 1))
+        For pair = 0 To slotValues.Length - 1 Step 2
+            SetSlot("v" & slotValues(pair).ToString("00"), slotValues(pair + 1))
         Next
     End Sub
 

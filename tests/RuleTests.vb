@@ -155,8 +155,8 @@ Public Class RuleTests
         Finish("D", 7000)
         Assert.Equal({"9000", "B", "9000", "C", "7000", "D", "5000", "A"}, TopTen().Take(8))
         Assert.Equal("0", TopTen()(8))
-        For i = 1 To 6
-            Finish("E" & i, 1000 * i)
+        For n = 1 To 6
+            Finish("E" & n, 1000 * n)
         Next
         Assert.Equal({"6000", "E6", "5000", "A"}, TopTen().Skip(6).Take(4))
         Assert.Equal({"1000", "E1"}, TopTen().Skip(18))
