@@ -23,15 +23,16 @@ Module ChildRun
     ''' <summary>The same on a display of its own of the size given ("1000x700"), under Xvfb.</summary>
     Public Function RunOn(screen As String, folder As String, ParamArray menuItems() As String) As String
         Dim command = """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MagnificentSolitaire.Tests.exe") & """ """ & folder & """ " & String.Join(" ", menuItems)
-        Dim info As New ProcessStartInfo("mono", command) With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+        Dim info As New ProcessStartInfo("mono", command) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = folder}
         If screen <> "" Then
             info.FileName = "xvfb-run"
             info.Arguments = "-a -s ""-screen 0 " & screen & "x24"" mono " & command
         End If
         Using p = Process.Start(info)
+            Dim errors = p.StandardError.ReadToEndAsync()
             Dim output = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
-            Return output
+            Return output & errors.Result
         End Using
     End Function
 
