@@ -2,20 +2,6 @@
 Public Class DialogTests
     Inherits ProgramTest
 
-    Private Shared Function Picture(name As String, format As Imaging.ImageFormat) As String
-        Dim file = Path.Combine(RunFolder, name)
-        Using b As New Bitmap(8, 8)
-            b.Save(file, format)
-        End Using
-        Return file
-    End Function
-
-    Private Shared Sub WriteCustom(background As String, cardBack As String)
-        FileOpen(3, Path.Combine(RunFolder, "Data", "custom.dat"), OpenMode.Output)
-        Write(3, background <> "", background, cardBack <> "", cardBack)
-        FileClose(3)
-    End Sub
-
     <Fact>
     Public Sub NameIsEnteredOrBecomesUnknownPlayer()
         Game.Play(
@@ -173,12 +159,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub TopTenShowsEachRankInItsFormatWithTheLeaderMarked()
-        FileOpen(1, Path.Combine(RunFolder, "Data", "topscore.dat"), OpenMode.Output)
-        Write(1, 1234567, "Ann", 26400, "Bob", 500, "Cy")
-        For rank = 4 To 10
-            Write(1, 0, "")
-        Next
-        FileClose(1)
+        WriteScores(1234567, "Ann", 26400, "Bob", 500, "Cy")
         Dim labels As New Dictionary(Of String, Label)
         Dim pulsars As Boolean
         During(Sub() MainForm.mnu_Scores_ViewScores.PerformClick(),
@@ -198,12 +179,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub ResetScoresEmptiesTheTopTenOnlyOnYes()
-        FileOpen(1, Path.Combine(RunFolder, "Data", "topscore.dat"), OpenMode.Output)
-        Write(1, 26400, "Bob")
-        For rank = 2 To 10
-            Write(1, 0, "")
-        Next
-        FileClose(1)
+        WriteScores(26400, "Bob")
         Dim scores = Function() File.ReadAllText(Path.Combine(RunFolder, "Data", "topscore.dat"))
         Dim before = scores()
         During(Sub() MainForm.mnu_Scores_ResetScores.PerformClick(), Answer(DialogResult.No))

@@ -14,13 +14,8 @@ Public Class ExitTests
     <Fact>
     Public Sub ExitSavesTheSettingsAndTheNextStartReadsThemBack()
         Dim folder = RunFolder
-        Dim felt = Path.Combine(folder, "felt.gif")
-        Using picture As New Bitmap(8, 8)
-            picture.Save(felt, Imaging.ImageFormat.Gif)
-        End Using
-        FileOpen(3, Path.Combine(folder, "Data", "custom.dat"), OpenMode.Output)
-        Write(3, True, felt, False, "")
-        FileClose(3)
+        Dim felt = Picture("felt.gif", Imaging.ImageFormat.Gif)
+        WriteCustom(felt, "")
         FileOpen(4, Path.Combine(folder, "Data", "browser.dat"), OpenMode.Output)
         Write(4, "/usr/bin/browser.exe")
         FileClose(4)

@@ -8,11 +8,9 @@ Imports System.Runtime.ExceptionServices
 Public Module Game
 
     Public Class Dialog
-        Public ReadOnly Form As Form
         Public ReadOnly Title As String
         Public ReadOnly Text As String
         Sub New(f As Form)
-            Form = f
             Title = f.Text
             Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If field IsNot Nothing Then Text = CStr(field.GetValue(f)).Replace(vbCr, "")
@@ -53,6 +51,32 @@ Public Module Game
         Return Path.Combine(RunFolder, "C:\Program Files\xTempFiles\" & name)
     End Function
 
+    ''' <summary>An 8 x 8 picture file in the run folder.</summary>
+    Public Function Picture(name As String, format As Imaging.ImageFormat) As String
+        Dim file = Path.Combine(RunFolder, name)
+        Using b As New Bitmap(8, 8)
+            b.Save(file, format)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>Writes custom.dat as the program does at exit ("" for no custom image).</summary>
+    Public Sub WriteCustom(background As String, cardBack As String)
+        FileOpen(3, Path.Combine(RunFolder, "Data", "custom.dat"), OpenMode.Output)
+        Write(3, background <> "", background, cardBack <> "", cardBack)
+        FileClose(3)
+    End Sub
+
+    ''' <summary>Writes topscore.dat with the score, name pairs given and the other ranks empty.</summary>
+    Public Sub WriteScores(ParamArray scoreThenName() As Object)
+        FileOpen(1, Path.Combine(RunFolder, "Data", "topscore.dat"), OpenMode.Output)
+        Write(1, scoreThenName)
+        For rank = scoreThenName.Length \ 2 + 1 To 10
+            Write(1, 0, "")
+        Next
+        FileClose(1)
+    End Sub
+
     ''' <summary>
     ''' Runs Sub Main in a fresh run folder (or the one given) and calls body once the game is ready
     ''' for the timer and no dialog is open. prepare may change the run folder before the start.
@@ -85,10 +109,6 @@ Public Module Game
         mod_Main.Main()
         starter.Stop()
         answerer.Stop()
-        For Each t In {MainForm.timer_Display, MainForm.timer_PopUpNotice, MainForm.timer_Initial_FlipDeck,
-                       MainForm.timer_Initial_SlideCard, MainForm.timer_Other_SlideCards}
-            t.Enabled = False
-        Next
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
