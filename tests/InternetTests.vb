@@ -64,12 +64,14 @@ Public Class InternetTests
     End Sub
 
     <Fact>
-    Public Sub HelpContentsFindsTheHelpFileBesideTheProgram()
+    Public Sub HelpContentsOpensTheHelpFileAndTheGameGoesOn()
         Assert.Equal(Shortcut.F1, MainForm.mnu_Help_Contents.Shortcut)
-        Dim output = ChildRun.Run(RunFolder, "mnu_Help_Contents")
-        ' Mono here hands no document to a viewer and refuses to start one it finds (PLATFORM.md);
-        ' a help file that is missing gives "Cannot find the specified file" instead.
-        Assert.Contains("Win32Exception (0x80004005): Access denied", output)
+        ' A process of its own: the program looks for Help/ beside the exe it runs in.
+        Dim output = ChildRun.Run(RunFolder, "mnu_Help_Contents", "mnu_Help_About")
+        Dim help = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help", "Quick Action Help.chm")
+        Assert.Equal(help, File.ReadAllText(Path.Combine(RunFolder, "help.log")).Trim())
+        Assert.Contains("DIALOG|About|", output)
+        Assert.DoesNotContain("Exception", output)
     End Sub
 
     <Fact>
