@@ -115,7 +115,7 @@ Partial Public Class Form1
         ' Deals only after the card back and background, including any fallbacks, have been
         ' settled.
         DealCards()
-        StartUp = False
+        StartingUp = False
 
         ' The trial count and the FreeOver pop-up apply only to an unregistered copy.
         If RegisteredVersion = False Then

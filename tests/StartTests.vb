@@ -13,6 +13,7 @@ Public Class StartTests
                 Assert.Equal("C:\Program Files\Internet Explorer\iexplore.exe", BrowserPath)
                 Assert.True(File.Exists(Marker("MS-VT-001.DAT")))
                 Assert.True(MainForm.Visible)
+                Assert.False(StartingUp)
                 For n = 1 To 22
                     Dim code = CInt(Slot("C" & n.ToString("00")))
                     Assert.Equal((code - 1) Mod 13 + 1, CInt(Slot("v" & n.ToString("00"))))
