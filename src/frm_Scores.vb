@@ -64,12 +64,11 @@ Public Class frm_Scores
             pic_L_Pulsar.Visible = True
             pic_R_Pulsar.Visible = True
 
-            ' Scores from 1 to 999, and fractions between 999999 and 1000000, match neither case,
-            ' so the label keeps whatever text it already has.
+            ' Scores under 1000000 are padded to four digits, as the game's score is.
             Select Case dblScore_1
-                ' For example, 12345 shows as "12,345" and 1234567 under the second pattern shows
-                ' as "1,234,567".
-                Case 1000 To 999999
+                ' For example, 500 shows as "0,500", 12345 as "12,345" and 1234567 under the
+                ' second pattern as "1,234,567".
+                Case Is < 1000000
                     lbl_Score_1.Text = Format(dblScore_1, "0,000")
                 Case Is >= 1000000
                     lbl_Score_1.Text = Format(dblScore_1, "0,000,000")
@@ -97,7 +96,7 @@ Public Class frm_Scores
         ' rules as slot 1.
         If dblScore_2 > 0 Then
             Select Case dblScore_2
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_2.Text = Format(dblScore_2, "0,000")
                 Case Is >= 1000000
                     lbl_Score_2.Text = Format(dblScore_2, "0,000,000")
@@ -113,7 +112,7 @@ Public Class frm_Scores
 
         If dblScore_3 > 0 Then
             Select Case dblScore_3
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_3.Text = Format(dblScore_3, "0,000")
                 Case Is >= 1000000
                     lbl_Score_3.Text = Format(dblScore_3, "0,000,000")
@@ -129,7 +128,7 @@ Public Class frm_Scores
 
         If dblScore_4 > 0 Then
             Select Case dblScore_4
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_4.Text = Format(dblScore_4, "0,000")
                 Case Is >= 1000000
                     lbl_Score_4.Text = Format(dblScore_4, "0,000,000")
@@ -145,7 +144,7 @@ Public Class frm_Scores
 
         If dblScore_5 > 0 Then
             Select Case dblScore_5
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_5.Text = Format(dblScore_5, "0,000")
                 Case Is >= 1000000
                     lbl_Score_5.Text = Format(dblScore_5, "0,000,000")
@@ -161,7 +160,7 @@ Public Class frm_Scores
 
         If dblScore_6 > 0 Then
             Select Case dblScore_6
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_6.Text = Format(dblScore_6, "0,000")
                 Case Is >= 1000000
                     lbl_Score_6.Text = Format(dblScore_6, "0,000,000")
@@ -177,7 +176,7 @@ Public Class frm_Scores
 
         If dblScore_7 > 0 Then
             Select Case dblScore_7
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_7.Text = Format(dblScore_7, "0,000")
                 Case Is >= 1000000
                     lbl_Score_7.Text = Format(dblScore_7, "0,000,000")
@@ -193,7 +192,7 @@ Public Class frm_Scores
 
         If dblScore_8 > 0 Then
             Select Case dblScore_8
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_8.Text = Format(dblScore_8, "0,000")
                 Case Is >= 1000000
                     lbl_Score_8.Text = Format(dblScore_8, "0,000,000")
@@ -209,7 +208,7 @@ Public Class frm_Scores
 
         If dblScore_9 > 0 Then
             Select Case dblScore_9
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_9.Text = Format(dblScore_9, "0,000")
                 Case Is >= 1000000
                     lbl_Score_9.Text = Format(dblScore_9, "0,000,000")
@@ -225,7 +224,7 @@ Public Class frm_Scores
 
         If dblScore_10 > 0 Then
             Select Case dblScore_10
-                Case 1000 To 999999
+                Case Is < 1000000
                     lbl_Score_10.Text = Format(dblScore_10, "0,000")
                 Case Is >= 1000000
                     lbl_Score_10.Text = Format(dblScore_10, "0,000,000")

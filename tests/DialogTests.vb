@@ -170,7 +170,7 @@ Public Class DialogTests
                    Next
                    ScoreForm.btn_Close.PerformClick()
                End Sub)
-        Assert.Equal({"1,234,567", "Ann", "26,400", "Bob", "0", "Cy", "0", ""},
+        Assert.Equal({"1,234,567", "Ann", "26,400", "Bob", "0,500", "Cy", "0", ""},
                      {"Score_1", "Name_1", "Score_2", "Name_2", "Score_3", "Name_3", "Score_4", "Name_4"}.Select(Function(n) labels("lbl_" & n).Text))
         Assert.Equal(Color.Red, labels("lbl_Name_1").ForeColor)
         Assert.Equal(Color.White, labels("lbl_Name_2").ForeColor)
