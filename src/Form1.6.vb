@@ -435,17 +435,21 @@ Partial Public Class Form1
                 ' The five-minute mark shows "05:00" without a chime. The time-up alert waits one
                 ' more second.
                 Case 300 : lbl_TimeDisplay.Text = "05:00"
-                ' The bonus alert fires only on a tick whose elapsed time is exactly 301. Values
+                ' The bonus alert fires only on a tick whose elapsed time is exactly 301, and
+                ' PlayedWAV keeps a second tick in that second from showing it again. Values
                 ' above 301 match no case, so the label is not updated.
                 Case 301
-                    If (Sound = ExitTemp) Then
-                        WAV_FileName = "time-up.wav"
-                        PlayWAVfile()
+                    If PlayedWAV = False Then
+                        PlayedWAV = True
+                        If (Sound = ExitTemp) Then
+                            WAV_FileName = "time-up.wav"
+                            PlayWAVfile()
+                        End If
+                        ' The message box is modal, and RefreshAllCards then repaints the cards,
+                        ' which clears any outlines.
+                        MsgBox("Sorry... Time has expired to earn additional bonus points. " & NL & "Please continue and finish your game. ", MsgBoxStyle.OkOnly, "Bonus Alert")
+                        RefreshAllCards()
                     End If
-                    ' The message box is modal, and RefreshAllCards then repaints the cards, which
-                    ' clears any outlines.
-                    MsgBox("Sorry... Time has expired to earn additional bonus points. " & NL & "Please continue and finish your game. ", MsgBoxStyle.OkOnly, "Bonus Alert")
-                    RefreshAllCards()
             End Select      ' End Case Statement for Time Display
         End If      ' End If ElapsedTime is greater than 60
     End Sub

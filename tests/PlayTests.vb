@@ -42,7 +42,10 @@ Public Class PlayTests
                 Assert.True(PlayedWAV)
                 TickAt(125)
                 Assert.Equal("02:05", MainForm.lbl_TimeDisplay.Text)
-                Dim alert = During(Sub() TickAt(301))
+                Dim alert = During(Sub()
+                                       TickAt(301)
+                                       TickAt(301)
+                                   End Sub)
                 Assert.StartsWith("Sorry... Time has expired", alert.Single().Text)
             End Sub)
     End Sub
