@@ -322,7 +322,7 @@ Partial Public Class Form1
                 MainForm.mnu_Options_GameDeck_Domino.Enabled = False
             Else
                 MainForm.mnu_Options_GameDeck_Standard.Checked = False
-                MainForm.mnu_Options_GameDeck_Standard.Enabled = True
+                MainForm.mnu_Options_GameDeck_Standard.Enabled = False
                 MainForm.mnu_Options_GameDeck_Domino.Checked = True
                 MainForm.mnu_Options_GameDeck_Domino.Enabled = False
             End If
