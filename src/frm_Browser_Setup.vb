@@ -9,13 +9,15 @@ Public Class frm_Browser_Setup
         If strTemp = "" Then
             MsgBox("If you choose not to enter the requested Target " & NL & "information, please use the Cancel button. ", vbOKOnly, "Registration Alert")
         Else
+            ' A path pasted without quotes gets them, so the checks below read it the same way.
+            If Microsoft.VisualBasic.Left(strTemp, 1) <> """" Then strTemp = """" & strTemp & """"
             ' Trimmed length, used below to drop the first and last characters: 12 characters keep
             ' the middle 10.
             I = Len(strTemp)
             'Verify that they entered a valid path to the browser
             strTemp1 = Microsoft.VisualBasic.Right(strTemp, 5)
-            ' Takes the four characters before the last one, so the target must end in a closing
-            ' quote: "C:\x\a.exe" with its quotes gives .exe.
+            ' Takes the four characters before the closing quote: "C:\x\a.exe" with its quotes gives
+            ' .exe.
             strTemp1 = Microsoft.VisualBasic.Left(strTemp1, 4)
             ' Lowercased first, so a target ending in .EXE also passes.
             If LCase(strTemp1) <> ".exe" Then

@@ -17,11 +17,11 @@ Public Class InternetTests
     End Function
 
     <Fact>
-    Public Sub BrowserSetupTakesOnlyAQuotedPathEndingInExe()
+    Public Sub BrowserSetupTakesOnlyAPathEndingInExe()
         BrowserPath = "old.exe"
         Dim shown = During(Sub() MainForm.mnu_Internet_Browser.PerformClick(),
             Sub(f)
-                For Each target In {"", """/usr/bin/browser""", "/usr/bin/browser.exe"}
+                For Each target In {"", """/usr/bin/browser"""}
                     BrowserForm.txt_Target.Text = target
                     BrowserForm.btn_OK.PerformClick()
                 Next
@@ -30,7 +30,7 @@ Public Class InternetTests
                 BrowserForm.txt_Target.Text = " """ & Browser & """ "
                 BrowserForm.btn_OK.PerformClick()
             End Sub)
-        Assert.Equal({"Browser Setup", "Registration Alert", "Browser Setup Alert", "Browser Setup Alert"}, shown.Select(Function(d) d.Title))
+        Assert.Equal({"Browser Setup", "Registration Alert", "Browser Setup Alert"}, shown.Select(Function(d) d.Title))
         Assert.Equal(Browser, BrowserPath)
         During(Sub() MainForm.mnu_Internet_Browser.PerformClick(),
             Sub(f)
