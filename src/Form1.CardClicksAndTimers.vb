@@ -177,15 +177,13 @@ Partial Public Class Form1
     ''' timer_Initial_SlideCard.
     ''' </summary>
     Private Sub timer_Initial_FlipDeck_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer_Initial_FlipDeck.Tick
-        Dim ExitTemp As Boolean = True
-
         'Load Card #23 for traditional Solitaire Game Start
         cTemp = C23
         LoadCards()
         v23 = vTemp
         ' This section Flips Deck Back Card
         If (UseDeck = 1) Then
-            If (CustomCardBack = ExitTemp) Then
+            If (CustomCardBack = True) Then
                 MainForm.pic_Deck.Image = CardForm.pic_Temp.Image
                 CardForm.pic_Temp.Image = Nothing
             Else
@@ -194,7 +192,7 @@ Partial Public Class Form1
             End If
 
         Else
-            If (CustomCardBack = ExitTemp) Then
+            If (CustomCardBack = True) Then
                 MainForm.pic_Deck.Image = CardForm.pic_CustomTemp.Image
             Else
                 MainForm.pic_Deck.Image = CardForm2.pic_Temp.Image
@@ -202,7 +200,7 @@ Partial Public Class Form1
             End If
         End If
 
-        If (Sound = ExitTemp) Then
+        If (Sound = True) Then
             WAV_FileName = "flipcard.wav"
             PlayWAVfile()
         End If
@@ -216,13 +214,11 @@ Partial Public Class Form1
     ''' stops.
     ''' </summary>
     Private Sub timer_Initial_SlideCard_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer_Initial_SlideCard.Tick
-        Dim ExitTemp As Boolean = True
-
         DeckCardsLeft()
 
         ' This section deals Card #23 for Initial game start
         LoadBack()
-        If (CustomCardBack = ExitTemp) Then
+        If (CustomCardBack = True) Then
             MainForm.pic_Deck.Image = CardForm.pic_CustomTemp.Image
         Else
             MainForm.pic_Deck.Image = CardForm.pic_Temp.Image
@@ -241,7 +237,7 @@ Partial Public Class Form1
             CardForm2.pic_Temp.Image = Nothing
         End If
         MainForm.pic_Card_23.Visible = True
-        If (Sound = ExitTemp) Then
+        If (Sound = True) Then
             WAV_FileName = "slidecard.wav"
             PlayWAVfile()
         End If
@@ -250,10 +246,10 @@ Partial Public Class Form1
         LastAction = "Ready for Timer"
         ' File errors are reported only after the deal has finished, naming the files held in
         ' strTemp1 and strTemp2.
-        If (CB_FileError = ExitTemp) Then
+        If (CB_FileError = True) Then
             MsgBox("Selected Card Back file, " & Chr(34) & strTemp1 & Chr(34) & " " & NL & "has been moved or has been deleted. ", MsgBoxStyle.Exclamation, "File Error")
         End If
-        If (BG_FileError = ExitTemp) Then
+        If (BG_FileError = True) Then
             MsgBox("Selected Background file, " & Chr(34) & strTemp2 & Chr(34) & " " & NL & "has been moved or has been deleted. ", MsgBoxStyle.Exclamation, "File Error")
         End If
     End Sub
@@ -262,13 +258,11 @@ Partial Public Class Form1
     ''' Runs once per draw and then disables itself.
     ''' </summary>
     Private Sub timer_Other_SlideCards_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer_Other_SlideCards.Tick
-        Dim ExitTemp As Boolean = True
-
         ' With DeckNum at 0 nothing is dealt, but the game-over check below still runs.
         If DeckNum > 0 Then
             If DeckNum > 1 Then
                 LoadBack()
-                If (CustomCardBack = ExitTemp) Then
+                If (CustomCardBack = True) Then
                     MainForm.pic_Deck.Image = CardForm.pic_CustomTemp.Image
                 Else
                     MainForm.pic_Deck.Image = CardForm.pic_Temp.Image
@@ -293,7 +287,7 @@ Partial Public Class Form1
                 MainForm.pic_Card_23.Visible = True
             End If
 
-            If (Sound = ExitTemp) Then
+            If (Sound = True) Then
                 WAV_FileName = "slidecard.wav"
                 PlayWAVfile()
             End If
@@ -309,8 +303,6 @@ Partial Public Class Form1
     ''' Shows the elapsed game time as mm:ss and plays the minute chimes and the time-up alert.
     ''' </summary>
     Private Sub timer_Display_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timer_Display.Tick
-        Dim ExitTemp As Boolean = True
-
         ' Set All Variables
         strTemp = DateAndTime.TimeString
         ' TimeString is "HH:mm:ss" on a 24-hour clock. The first tick stores the start time in
@@ -387,7 +379,7 @@ Partial Public Class Form1
             End If
         ElseIf (ElapsedTime = 60) Then
             lbl_TimeDisplay.Text = "01:00"
-            If (Sound = ExitTemp) Then
+            If (Sound = True) Then
                 ' PlayedWAV stops a second tick in the same second from chiming twice. The chime
                 ' plays only if a tick lands exactly on 60, 120, 180 or 240.
                 If PlayedWAV = False Then
@@ -403,7 +395,7 @@ Partial Public Class Form1
                 Case 61 To 69 : lbl_TimeDisplay.Text = "01:0" & ElapsedTime - 60 : PlayedWAV = False
                 Case 70 To 119 : lbl_TimeDisplay.Text = "01:" & ElapsedTime - 60 : PlayedWAV = False
                 Case 120 : lbl_TimeDisplay.Text = "02:00"
-                    If (Sound = ExitTemp) Then
+                    If (Sound = True) Then
                         If PlayedWAV = False Then
                             WAV_FileName = "per-minute.wav"
                             PlayWAVfile()
@@ -413,7 +405,7 @@ Partial Public Class Form1
                 Case 121 To 129 : lbl_TimeDisplay.Text = "02:0" & ElapsedTime - 120 : PlayedWAV = False
                 Case 130 To 179 : lbl_TimeDisplay.Text = "02:" & ElapsedTime - 120 : PlayedWAV = False
                 Case 180 : lbl_TimeDisplay.Text = "03:00"
-                    If (Sound = ExitTemp) Then
+                    If (Sound = True) Then
                         If PlayedWAV = False Then
                             WAV_FileName = "per-minute.wav"
                             PlayWAVfile()
@@ -423,7 +415,7 @@ Partial Public Class Form1
                 Case 181 To 189 : lbl_TimeDisplay.Text = "03:0" & ElapsedTime - 180 : PlayedWAV = False
                 Case 190 To 239 : lbl_TimeDisplay.Text = "03:" & ElapsedTime - 180 : PlayedWAV = False
                 Case 240 : lbl_TimeDisplay.Text = "04:00"
-                    If (Sound = ExitTemp) Then
+                    If (Sound = True) Then
                         If PlayedWAV = False Then
                             WAV_FileName = "per-minute.wav"
                             PlayWAVfile()
@@ -441,7 +433,7 @@ Partial Public Class Form1
                 Case 301
                     If PlayedWAV = False Then
                         PlayedWAV = True
-                        If (Sound = ExitTemp) Then
+                        If (Sound = True) Then
                             WAV_FileName = "time-up.wav"
                             PlayWAVfile()
                         End If

@@ -71,30 +71,28 @@ Public Class frm_Backs
     ''' as they were, but the custom back is still cleared.
     ''' </summary>
     Private Sub MadeSelection()
-        Dim Checked As Boolean = True
-
-        If rad_01.Checked = Checked Then
+        If rad_01.Checked = True Then
             mod_Main.BackNum = 1
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_01.Image
-        ElseIf rad_02.Checked = Checked Then
+        ElseIf rad_02.Checked = True Then
             mod_Main.BackNum = 2
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_02.Image
-        ElseIf rad_03.Checked = Checked Then
+        ElseIf rad_03.Checked = True Then
             mod_Main.BackNum = 3
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_03.Image
-        ElseIf rad_04.Checked = Checked Then
+        ElseIf rad_04.Checked = True Then
             mod_Main.BackNum = 4
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_04.Image
-        ElseIf rad_05.Checked = Checked Then
+        ElseIf rad_05.Checked = True Then
             mod_Main.BackNum = 5
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_05.Image
-        ElseIf rad_06.Checked = Checked Then
+        ElseIf rad_06.Checked = True Then
             mod_Main.BackNum = 6
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_06.Image
-        ElseIf rad_07.Checked = Checked Then
+        ElseIf rad_07.Checked = True Then
             mod_Main.BackNum = 7
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_07.Image
-        ElseIf rad_08.Checked = Checked Then
+        ElseIf rad_08.Checked = True Then
             mod_Main.BackNum = 8
             mod_Main.MainForm.pic_Deck.Image = mod_Main.BackForm.pic_08.Image
         End If

@@ -104,7 +104,6 @@ Public Class frm_Recap
         '=============================================================
         'Purges here:
         '=============================================================
-        Const DrumRoll As Boolean = True
 
         '===============================
         'Shut off the Timer to start sound
@@ -114,7 +113,7 @@ Public Class frm_Recap
         '===============================
         'If the player wants sound, play it
         '===============================
-        If Sound = DrumRoll Then
+        If Sound = True Then
             ' PlayWAVfile takes no argument, so WAV_FileName must be set before the call.
             WAV_FileName = "drum-roll.wav"
             PlayWAVfile()

@@ -243,8 +243,6 @@ Module mod_Main
     ''' everything that must persist has to be written before it.
     ''' </summary>
     Public Sub EndGame()
-        Dim IsTrue As Boolean = True
-
         If RegisteredVersion = False Then
             ' The second marker is written at most once per run. FreeOver is 1 either because Main
             ' found the file or because this block already wrote it.
@@ -273,13 +271,13 @@ Module mod_Main
         ' Write emits delimited fields that Input reads back in order. An empty string is written
         ' when a custom image is off so the file always has four fields.
         Write(3, CustomBackground)
-        If CustomBackground = IsTrue Then
+        If CustomBackground = True Then
             Write(3, strCustomBackground)
         Else
             Write(3, "")
         End If
         Write(3, CustomCardBack)
-        If CustomCardBack = IsTrue Then
+        If CustomCardBack = True Then
             Write(3, strCustomCardBack)
         Else
             Write(3, "")
@@ -292,7 +290,7 @@ Module mod_Main
 
         ' PlayWAVfile plays synchronously, so the exit sound finishes before End ends the process.
         ' ExitSound 1 and any value other than 2 play nothing.
-        If Sound = IsTrue Then
+        If Sound = True Then
             Select Case ExitSound
                 Case 1
 
@@ -425,8 +423,6 @@ Module mod_Main
     ''' draws from CardForm; any other value draws from CardForm2.
     ''' </summary>
     Public Sub DisplayCards()
-        Dim LoadUpCard As Boolean = True
-
         ' LoadCards works through the shared cTemp, vTemp and pic_Temp fields, so the three steps
         ' on each line must stay in this order.
         cTemp = CStr(C01) : LoadCards() : v01 = vTemp
@@ -633,7 +629,7 @@ Module mod_Main
 
         ' LoadBack always writes CardForm.pic_Temp, even when UseDeck is 2.
         LoadBack() '(* Use either the custom card back or the one they selected
-        If CustomCardBack = LoadUpCard Then
+        If CustomCardBack = True Then
             ' With a custom back, the image must already be in CardForm.pic_CustomTemp, because
             ' LoadBack leaves it alone.
             MainForm.pic_Deck.Image = CardForm.pic_CustomTemp.Image
@@ -1114,8 +1110,7 @@ Module mod_Main
     ''' Plays only when Sound is True. SND_SYNC blocks the calling thread until the sound ends.
     ''' </summary>
     Public Sub PlayWAVfile()
-        Dim PlaySound As Boolean = True
-        If Sound = PlaySound Then
+        If Sound = True Then
             ' The full path is written back into WAV_FileName. A second call without resetting it
             ' would prefix the path twice.
             WAV_FileName = strPath & "/WAV/" & WAV_FileName

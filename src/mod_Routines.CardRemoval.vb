@@ -9,7 +9,6 @@ Partial Module mod_Routines
     Dim NewTotal1, NewTotal2 As Integer
     Dim ScoreIncrement As Long
     Dim Process As Integer
-    Dim fCard As Boolean = True
     Dim cCount As Integer = 0
     Dim TmpCalc As Integer
     Dim Increment As Long
@@ -17,161 +16,161 @@ Partial Module mod_Routines
     ' Each slot sets its value, its score weight and Process, the label to resume at after the
     ' first card. Weights fall with board position, from 77500 for slot 1 down to 7500 for slots
     ' 19 to 22.
-    If Pk01 = fCard Then
+    If Pk01 = True Then
       TmpCalc = v01
       Increment = 77500
       Process = 2
       GoTo Process01
     End If
 ChkCard2:
-    If Pk02 = fCard Then
+    If Pk02 = True Then
       TmpCalc = v02
       Increment = 67500
       Process = 3
       GoTo Process01
     End If
 ChkCard3:
-    If Pk03 = fCard Then
+    If Pk03 = True Then
       TmpCalc = v03
       Increment = 67500
       Process = 4
       GoTo Process01
     End If
 ChkCard4:
-    If Pk04 = fCard Then
+    If Pk04 = True Then
       TmpCalc = v04
       Increment = 57500
       Process = 5
       GoTo Process01
     End If
 ChkCard5:
-    If Pk05 = fCard Then
+    If Pk05 = True Then
       TmpCalc = v05
       Increment = 57500
       Process = 6
       GoTo Process01
     End If
 ChkCard6:
-    If Pk06 = fCard Then
+    If Pk06 = True Then
       TmpCalc = v06
       Increment = 57500
       Process = 7
       GoTo Process01
     End If
 ChkCard7:
-    If Pk07 = fCard Then
+    If Pk07 = True Then
       TmpCalc = v07
       Increment = 47500
       Process = 8
       GoTo Process01
     End If
 ChkCard8:
-    If Pk08 = fCard Then
+    If Pk08 = True Then
       TmpCalc = v08
       Increment = 47500
       Process = 9
       GoTo Process01
     End If
 ChkCard9:
-    If Pk09 = fCard Then
+    If Pk09 = True Then
       TmpCalc = v09
       Increment = 47500
       Process = 10
       GoTo Process01
     End If
 ChkCard10:
-    If Pk10 = fCard Then
+    If Pk10 = True Then
       TmpCalc = v10
       Increment = 47500
       Process = 11
       GoTo Process01
     End If
 ChkCard11:
-    If Pk11 = fCard Then
+    If Pk11 = True Then
       TmpCalc = v11
       Increment = 37500
       Process = 12
       GoTo Process01
     End If
 ChkCard12:
-    If Pk12 = fCard Then
+    If Pk12 = True Then
       TmpCalc = v12
       Increment = 37500
       Process = 13
       GoTo Process01
     End If
 ChkCard13:
-    If Pk13 = fCard Then
+    If Pk13 = True Then
       TmpCalc = v13
       Increment = 27500
       Process = 14
       GoTo Process01
     End If
 ChkCard14:
-    If Pk14 = fCard Then
+    If Pk14 = True Then
       TmpCalc = v14
       Increment = 27500
       Process = 15
       GoTo Process01
     End If
 ChkCard15:
-    If Pk15 = fCard Then
+    If Pk15 = True Then
       TmpCalc = v15
       Increment = 27500
       Process = 16
       GoTo Process01
     End If
 ChkCard16:
-    If Pk16 = fCard Then
+    If Pk16 = True Then
       TmpCalc = v16
       Increment = 27500
       Process = 17
       GoTo Process01
     End If
 ChkCard17:
-    If Pk17 = fCard Then
+    If Pk17 = True Then
       TmpCalc = v17
       Increment = 17500
       Process = 18
       GoTo Process01
     End If
 ChkCard18:
-    If Pk18 = fCard Then
+    If Pk18 = True Then
       TmpCalc = v18
       Increment = 17500
       Process = 19
       GoTo Process01
     End If
 ChkCard19:
-    If Pk19 = fCard Then
+    If Pk19 = True Then
       TmpCalc = v19
       Increment = 7500
       Process = 20
       GoTo Process01
     End If
 ChkCard20:
-    If Pk20 = fCard Then
+    If Pk20 = True Then
       TmpCalc = v20
       Increment = 7500
       Process = 21
       GoTo Process01
     End If
 ChkCard21:
-    If Pk21 = fCard Then
+    If Pk21 = True Then
       TmpCalc = v21
       Increment = 7500
       Process = 22
       GoTo Process01
     End If
 ChkCard22:
-    If Pk22 = fCard Then
+    If Pk22 = True Then
       TmpCalc = v22
       Increment = 7500
       Process = 23
       GoTo Process01
     End If
 ChkCard23:
-    If Pk23 = fCard Then
+    If Pk23 = True Then
       ' The up card scores nothing and sets no Process. If it is the first card found, Process
       ' stays 0, no case below matches, and the sub exits with no message.
       TmpCalc = v23
@@ -282,167 +281,166 @@ LikeCards:
   End Sub
   Public Sub RemoveHiLiteCards()
     Dim fAct As Boolean
-    Dim fCard As Boolean = True
 
     fAct = True
 
     ' This is checked before anything is removed, because DisplayLastUpCard later shortens
     ' UnderUpCard. An empty string means nothing lies under the up card, so its picture is hidden.
-    If Pk23 = fCard Then
+    If Pk23 = True Then
       If UnderUpCard = "" Then
         MainForm.pic_Card_23.Visible = False
         fAct = False
       End If
     End If
 
-    If Pk01 = fCard Then
+    If Pk01 = True Then
       MainForm.pic_Card_01.Visible = False
       Pk01 = False
       v01 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk02 = fCard Then
+    If Pk02 = True Then
       MainForm.pic_Card_02.Visible = False
       Pk02 = False
       v02 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk03 = fCard Then
+    If Pk03 = True Then
       MainForm.pic_Card_03.Visible = False
       Pk03 = False
       v03 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk04 = fCard Then
+    If Pk04 = True Then
       MainForm.pic_Card_04.Visible = False
       Pk04 = False
       v04 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk05 = fCard Then
+    If Pk05 = True Then
       MainForm.pic_Card_05.Visible = False
       Pk05 = False
       v05 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk06 = fCard Then
+    If Pk06 = True Then
       MainForm.pic_Card_06.Visible = False
       Pk06 = False
       v06 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk07 = fCard Then
+    If Pk07 = True Then
       MainForm.pic_Card_07.Visible = False
       Pk07 = False
       v07 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk08 = fCard Then
+    If Pk08 = True Then
       MainForm.pic_Card_08.Visible = False
       Pk08 = False
       v08 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk09 = fCard Then
+    If Pk09 = True Then
       MainForm.pic_Card_09.Visible = False
       Pk09 = False
       v09 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk10 = fCard Then
+    If Pk10 = True Then
       MainForm.pic_Card_10.Visible = False
       Pk10 = False
       v10 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk11 = fCard Then
+    If Pk11 = True Then
       MainForm.pic_Card_11.Visible = False
       Pk11 = False
       v11 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk12 = fCard Then
+    If Pk12 = True Then
       MainForm.pic_Card_12.Visible = False
       Pk12 = False
       v12 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk13 = fCard Then
+    If Pk13 = True Then
       MainForm.pic_Card_13.Visible = False
       Pk13 = False
       v13 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk14 = fCard Then
+    If Pk14 = True Then
       MainForm.pic_Card_14.Visible = False
       Pk14 = False
       v14 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk15 = fCard Then
+    If Pk15 = True Then
       MainForm.pic_Card_15.Visible = False
       Pk15 = False
       v15 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk16 = fCard Then
+    If Pk16 = True Then
       MainForm.pic_Card_16.Visible = False
       Pk16 = False
       v16 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk17 = fCard Then
+    If Pk17 = True Then
       MainForm.pic_Card_17.Visible = False
       Pk17 = False
       v17 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk18 = fCard Then
+    If Pk18 = True Then
       MainForm.pic_Card_18.Visible = False
       Pk18 = False
       v18 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk19 = fCard Then
+    If Pk19 = True Then
       MainForm.pic_Card_19.Visible = False
       Pk19 = False
       v19 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk20 = fCard Then
+    If Pk20 = True Then
       MainForm.pic_Card_20.Visible = False
       Pk20 = False
       v20 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk21 = fCard Then
+    If Pk21 = True Then
       MainForm.pic_Card_21.Visible = False
       Pk21 = False
       v21 = Nothing
       LastAction = "CardRemoved"
       CdOff += 1
     End If
-    If Pk22 = fCard Then
+    If Pk22 = True Then
       MainForm.pic_Card_22.Visible = False
       Pk22 = False
       v22 = Nothing
@@ -451,8 +449,8 @@ LikeCards:
     End If
     ' With cards still under it, the next one is taken from UnderUpCard. Otherwise a new up card
     ' is turned over. Pk23 is cleared either way.
-    If Pk23 = fCard Then
-      If fAct = fCard Then
+    If Pk23 = True Then
+      If fAct = True Then
         LastAction = "UsedUpCard-ShowLast"
         DisplayLastUpCard()
         Pk23 = False

@@ -5,12 +5,11 @@ Partial Module mod_Routines
     ''' EncryptTopScore.
     ''' </summary>
     Public Sub WriteTopTen()
-        Dim blnWriteToTopscore, valid As Boolean
+        Dim blnWriteToTopscore As Boolean
         ' Even-numbered names hold game names and odd-numbered ones hold scores, one pair per
         ' rank: s3/s4 is rank one, s5/s6 rank two, and so on down to s21/s22 at rank ten.
         Dim s4, s6, s8, s10, s12, s14, s16, s18, s20, s22 As String
         Dim s3, s5, s7, s9, s11, s13, s15, s17, s19, s21 As Double
-        valid = True
         blnWriteToTopscore = False
         ' This runs before the Game Aid check, so the menu is enabled again after every finished
         ' game, including assisted ones that exit early.
@@ -819,8 +818,7 @@ Partial Module mod_Routines
 
         End If
         FileClose(2)
-        ' valid is always True here, so this test is the same as testing the flag alone.
-        If blnWriteToTopscore = valid Then
+        If blnWriteToTopscore = True Then
             ' With a Score of 1250, the text is DateString, then " = 1250 - ", then GameName. It
             ' is passed to EncryptTopScore through strToEncrypt rather than as an argument.
             strToEncrypt = DateString & " = " & Score & " - " & GameName
