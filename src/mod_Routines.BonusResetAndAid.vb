@@ -198,8 +198,8 @@ Partial Module mod_Routines
         Dim vTest6 As Integer
         Dim vTest7 As Integer
         Dim I As Integer
-        Dim vL As Integer
-        Dim vV As Integer
+        Dim NextCheck As Integer
+        Dim CardValue As Integer
 
         ' Cleared first so that every path that finds no match leaves False.
         AvailableMove = False
@@ -208,140 +208,140 @@ Partial Module mod_Routines
         ' are zero. The later checks follow the same pattern with their own positions. v08, v09
         ' and v19 to v23 need nothing else cleared.
         If v01 <> 0 And v02 = 0 And v03 = 0 Then
-            vV = v01
-            vL = 2
+            CardValue = v01
+            NextCheck = 2
             GoTo StoreValue
         End If
 Check02:
         If v02 <> 0 And v04 = 0 And v05 = 0 Then
-            vV = v02
-            vL = 3
+            CardValue = v02
+            NextCheck = 3
             GoTo StoreValue
         End If
 Check03:
         If v03 <> 0 And v05 = 0 And v06 = 0 Then
-            vV = v03
-            vL = 4
+            CardValue = v03
+            NextCheck = 4
             GoTo StoreValue
         End If
 Check04:
         If v04 <> 0 And v07 = 0 And v08 = 0 Then
-            vV = v04
-            vL = 5
+            CardValue = v04
+            NextCheck = 5
             GoTo StoreValue
         End If
 Check05:
         If v05 <> 0 And v08 = 0 And v09 = 0 Then
-            vV = v05
-            vL = 6
+            CardValue = v05
+            NextCheck = 6
             GoTo StoreValue
         End If
 Check06:
         If v06 <> 0 And v09 = 0 And v10 = 0 Then
-            vV = v06
-            vL = 7
+            CardValue = v06
+            NextCheck = 7
             GoTo StoreValue
         End If
 Check07:
         If v07 <> 0 And v11 = 0 Then
-            vV = v07
-            vL = 8
+            CardValue = v07
+            NextCheck = 8
             GoTo StoreValue
         End If
 Check08:
         If v08 <> 0 Then
-            vV = v08
-            vL = 9
+            CardValue = v08
+            NextCheck = 9
             GoTo StoreValue
         End If
 Check09:
         If v09 <> 0 Then
-            vV = v09
-            vL = 10
+            CardValue = v09
+            NextCheck = 10
             GoTo StoreValue
         End If
 Check10:
         If v10 <> 0 And v12 = 0 Then
-            vV = v10
-            vL = 11
+            CardValue = v10
+            NextCheck = 11
             GoTo StoreValue
         End If
 Check11:
         If v11 <> 0 And v13 = 0 And v14 = 0 Then
-            vV = v11
-            vL = 12
+            CardValue = v11
+            NextCheck = 12
             GoTo StoreValue
         End If
 Check12:
         If v12 <> 0 And v15 = 0 And v16 = 0 Then
-            vV = v12
-            vL = 13
+            CardValue = v12
+            NextCheck = 13
             GoTo StoreValue
         End If
 Check13:
         If v13 <> 0 And v17 = 0 Then
-            vV = v13
-            vL = 14
+            CardValue = v13
+            NextCheck = 14
             GoTo StoreValue
         End If
 Check14:
         If v14 <> 0 And v17 = 0 Then
-            vV = v14
-            vL = 15
+            CardValue = v14
+            NextCheck = 15
             GoTo StoreValue
         End If
 Check15:
         If v15 <> 0 And v18 = 0 Then
-            vV = v15
-            vL = 16
+            CardValue = v15
+            NextCheck = 16
             GoTo StoreValue
         End If
 Check16:
         If v16 <> 0 And v18 = 0 Then
-            vV = v16
-            vL = 17
+            CardValue = v16
+            NextCheck = 17
             GoTo StoreValue
         End If
 Check17:
         If v17 <> 0 And v19 = 0 And v20 = 0 Then
-            vV = v17
-            vL = 18
+            CardValue = v17
+            NextCheck = 18
             GoTo StoreValue
         End If
 Check18:
         If v18 <> 0 And v21 = 0 And v22 = 0 Then
-            vV = v18
-            vL = 19
+            CardValue = v18
+            NextCheck = 19
             GoTo StoreValue
         End If
 Check19:
         If v19 <> 0 Then
-            vV = v19
-            vL = 20
+            CardValue = v19
+            NextCheck = 20
             GoTo StoreValue
         End If
 Check20:
         If v20 <> 0 Then
-            vV = v20
-            vL = 21
+            CardValue = v20
+            NextCheck = 21
             GoTo StoreValue
         End If
 Check21:
         If v21 <> 0 Then
-            vV = v21
-            vL = 22
+            CardValue = v21
+            NextCheck = 22
             GoTo StoreValue
         End If
 Check22:
         If v22 <> 0 Then
-            vV = v22
-            vL = 23
+            CardValue = v22
+            NextCheck = 23
             GoTo StoreValue
         End If
 Check23:
         If v23 <> 0 Then
-            vV = v23
-            vL = 24
+            CardValue = v23
+            NextCheck = 24
             GoTo StoreValue
         End If
 Check24:
@@ -704,23 +704,23 @@ StoreValue:
         I = I + 1
         Select Case I
             Case 1
-                vTest1 = vV
+                vTest1 = CardValue
             Case 2
-                vTest2 = vV
+                vTest2 = CardValue
             Case 3
-                vTest3 = vV
+                vTest3 = CardValue
             Case 4
-                vTest4 = vV
+                vTest4 = CardValue
             Case 5
-                vTest5 = vV
+                vTest5 = CardValue
             Case 6
-                vTest6 = vV
+                vTest6 = CardValue
             Case 7
-                vTest7 = vV
+                vTest7 = CardValue
         End Select
-        ' vL must always name the check that follows the one that jumped here, or positions get
-        ' skipped or rechecked. 24 leads on to the pair test.
-        Select Case vL
+        ' NextCheck must always name the check that follows the one that jumped here, or positions
+        ' get skipped or rechecked. 24 leads on to the pair test.
+        Select Case NextCheck
             Case 2
                 GoTo Check02
             Case 3

@@ -8,174 +8,174 @@ Partial Module mod_Routines
   Public Sub CkForCardRemoval()
     Dim NewTotal1, NewTotal2 As Integer
     Dim ScoreIncrement As Long
-    Dim Process As Integer
+    Dim NextCheck As Integer
     Dim cCount As Integer = 0
-    Dim TmpCalc As Integer
+    Dim CardValue As Integer
     Dim Increment As Long
 
-    ' Each slot sets its value, its score weight and Process, the label to resume at after the
+    ' Each slot sets its value, its score weight and NextCheck, the label to resume at after the
     ' first card. Weights fall with board position, from 77500 for slot 1 down to 7500 for slots
     ' 19 to 22.
     If Pk01 = True Then
-      TmpCalc = v01
+      CardValue = v01
       Increment = 77500
-      Process = 2
-      GoTo Process01
+      NextCheck = 2
+      GoTo StoreValue
     End If
 ChkCard2:
     If Pk02 = True Then
-      TmpCalc = v02
+      CardValue = v02
       Increment = 67500
-      Process = 3
-      GoTo Process01
+      NextCheck = 3
+      GoTo StoreValue
     End If
 ChkCard3:
     If Pk03 = True Then
-      TmpCalc = v03
+      CardValue = v03
       Increment = 67500
-      Process = 4
-      GoTo Process01
+      NextCheck = 4
+      GoTo StoreValue
     End If
 ChkCard4:
     If Pk04 = True Then
-      TmpCalc = v04
+      CardValue = v04
       Increment = 57500
-      Process = 5
-      GoTo Process01
+      NextCheck = 5
+      GoTo StoreValue
     End If
 ChkCard5:
     If Pk05 = True Then
-      TmpCalc = v05
+      CardValue = v05
       Increment = 57500
-      Process = 6
-      GoTo Process01
+      NextCheck = 6
+      GoTo StoreValue
     End If
 ChkCard6:
     If Pk06 = True Then
-      TmpCalc = v06
+      CardValue = v06
       Increment = 57500
-      Process = 7
-      GoTo Process01
+      NextCheck = 7
+      GoTo StoreValue
     End If
 ChkCard7:
     If Pk07 = True Then
-      TmpCalc = v07
+      CardValue = v07
       Increment = 47500
-      Process = 8
-      GoTo Process01
+      NextCheck = 8
+      GoTo StoreValue
     End If
 ChkCard8:
     If Pk08 = True Then
-      TmpCalc = v08
+      CardValue = v08
       Increment = 47500
-      Process = 9
-      GoTo Process01
+      NextCheck = 9
+      GoTo StoreValue
     End If
 ChkCard9:
     If Pk09 = True Then
-      TmpCalc = v09
+      CardValue = v09
       Increment = 47500
-      Process = 10
-      GoTo Process01
+      NextCheck = 10
+      GoTo StoreValue
     End If
 ChkCard10:
     If Pk10 = True Then
-      TmpCalc = v10
+      CardValue = v10
       Increment = 47500
-      Process = 11
-      GoTo Process01
+      NextCheck = 11
+      GoTo StoreValue
     End If
 ChkCard11:
     If Pk11 = True Then
-      TmpCalc = v11
+      CardValue = v11
       Increment = 37500
-      Process = 12
-      GoTo Process01
+      NextCheck = 12
+      GoTo StoreValue
     End If
 ChkCard12:
     If Pk12 = True Then
-      TmpCalc = v12
+      CardValue = v12
       Increment = 37500
-      Process = 13
-      GoTo Process01
+      NextCheck = 13
+      GoTo StoreValue
     End If
 ChkCard13:
     If Pk13 = True Then
-      TmpCalc = v13
+      CardValue = v13
       Increment = 27500
-      Process = 14
-      GoTo Process01
+      NextCheck = 14
+      GoTo StoreValue
     End If
 ChkCard14:
     If Pk14 = True Then
-      TmpCalc = v14
+      CardValue = v14
       Increment = 27500
-      Process = 15
-      GoTo Process01
+      NextCheck = 15
+      GoTo StoreValue
     End If
 ChkCard15:
     If Pk15 = True Then
-      TmpCalc = v15
+      CardValue = v15
       Increment = 27500
-      Process = 16
-      GoTo Process01
+      NextCheck = 16
+      GoTo StoreValue
     End If
 ChkCard16:
     If Pk16 = True Then
-      TmpCalc = v16
+      CardValue = v16
       Increment = 27500
-      Process = 17
-      GoTo Process01
+      NextCheck = 17
+      GoTo StoreValue
     End If
 ChkCard17:
     If Pk17 = True Then
-      TmpCalc = v17
+      CardValue = v17
       Increment = 17500
-      Process = 18
-      GoTo Process01
+      NextCheck = 18
+      GoTo StoreValue
     End If
 ChkCard18:
     If Pk18 = True Then
-      TmpCalc = v18
+      CardValue = v18
       Increment = 17500
-      Process = 19
-      GoTo Process01
+      NextCheck = 19
+      GoTo StoreValue
     End If
 ChkCard19:
     If Pk19 = True Then
-      TmpCalc = v19
+      CardValue = v19
       Increment = 7500
-      Process = 20
-      GoTo Process01
+      NextCheck = 20
+      GoTo StoreValue
     End If
 ChkCard20:
     If Pk20 = True Then
-      TmpCalc = v20
+      CardValue = v20
       Increment = 7500
-      Process = 21
-      GoTo Process01
+      NextCheck = 21
+      GoTo StoreValue
     End If
 ChkCard21:
     If Pk21 = True Then
-      TmpCalc = v21
+      CardValue = v21
       Increment = 7500
-      Process = 22
-      GoTo Process01
+      NextCheck = 22
+      GoTo StoreValue
     End If
 ChkCard22:
     If Pk22 = True Then
-      TmpCalc = v22
+      CardValue = v22
       Increment = 7500
-      Process = 23
-      GoTo Process01
+      NextCheck = 23
+      GoTo StoreValue
     End If
 ChkCard23:
     If Pk23 = True Then
-      ' The up card scores nothing and sets no Process. If it is the first card found, Process
+      ' The up card scores nothing and sets no NextCheck. If it is the first card found, NextCheck
       ' stays 0, no case below matches, and the sub exits with no message.
-      TmpCalc = v23
+      CardValue = v23
       Increment = 0
-      GoTo Process01
+      GoTo StoreValue
     End If
 ' Reached after the second card, or by falling through when fewer than two were found. With none
 ' found, both totals are 0 and the like-cards message shows.
@@ -197,24 +197,24 @@ ChkResult:
     ElseIf NewTotal2 = NewTotal1 Then
       GoTo LikeCards
     End If
-Process01:
+StoreValue:
     cCount += 1
     Select Case cCount
 
       Case 1
-        NewTotal1 = TmpCalc
+        NewTotal1 = CardValue
         ' The weights of both cards are summed. Slots 1 and 2 give 77500 + 67500 = 145000, while
         ' slot 19 with the up card gives 7500.
         ScoreIncrement = Increment
 
       Case 2
-        NewTotal2 = TmpCalc
+        NewTotal2 = CardValue
         ScoreIncrement += Increment
         GoTo ChkResult
 
     End Select
 
-    Select Case Process
+    Select Case NextCheck
 
       Case 2
         GoTo ChkCard2
@@ -280,16 +280,16 @@ LikeCards:
     RefreshAllCards()
   End Sub
   Public Sub RemoveHiLiteCards()
-    Dim fAct As Boolean
+    Dim CardsUnderUpCard As Boolean
 
-    fAct = True
+    CardsUnderUpCard = True
 
     ' This is checked before anything is removed, because DisplayLastUpCard later shortens
     ' UnderUpCard. An empty string means nothing lies under the up card, so its picture is hidden.
     If Pk23 = True Then
       If UnderUpCard = "" Then
         MainForm.pic_Card_23.Visible = False
-        fAct = False
+        CardsUnderUpCard = False
       End If
     End If
 
@@ -450,7 +450,7 @@ LikeCards:
     ' With cards still under it, the next one is taken from UnderUpCard. Otherwise a new up card
     ' is turned over. Pk23 is cleared either way.
     If Pk23 = True Then
-      If fAct = True Then
+      If CardsUnderUpCard = True Then
         LastAction = "UsedUpCard-ShowLast"
         DisplayLastUpCard()
         Pk23 = False

@@ -143,154 +143,154 @@ Partial Module mod_Routines
 
         ' In VB.NET the As clause applies to every name in its group, so all of these are Integer
         ' and start at zero. LookAtNums counts the values collected so far.
-        Dim FirstTime, LookAtNums, CardNum As Integer, Num1, Num2, Num3, Num4, _
+        Dim NextCheck, LookAtNums, CardValue As Integer, Num1, Num2, Num3, Num4, _
             Num5, Num6, Num7 As Integer
 
         ' Each check below takes a slot only when it is nonzero and the slots named after it are
-        ' zero. FirstTime records which check fired, so BelongWithinTab1 can jump back to the
-        ' label right after that check. Its value is always the check's position plus one, from 2
-        ' for v01 to 24 for v23.
+        ' zero. NextCheck names the check right after the one that fired, so StoreValue can jump
+        ' back to it. Its value is always the check's position plus one, from 2 for v01 to 24 for
+        ' v23.
         If v01 <> 0 And v02 = 0 And v03 = 0 Then
-            CardNum = v01
-            FirstTime = 2
-            GoTo BelongWithinTab1
+            CardValue = v01
+            NextCheck = 2
+            GoTo StoreValue
         End If
-ImStillInside1:
+Check02:
         If v02 <> 0 And v04 = 0 And v05 = 0 Then
-            CardNum = v02
-            FirstTime = 3
-            GoTo BelongWithinTab1
+            CardValue = v02
+            NextCheck = 3
+            GoTo StoreValue
         End If
-ImStillInside2:
+Check03:
         If v03 <> 0 And v05 = 0 And v06 = 0 Then
-            CardNum = v03
-            FirstTime = 4
-            GoTo BelongWithinTab1
+            CardValue = v03
+            NextCheck = 4
+            GoTo StoreValue
         End If
-ImStillInside3:
+Check04:
         If v04 <> 0 And v07 = 0 And v08 = 0 Then
-            CardNum = v04
-            FirstTime = 5
-            GoTo BelongWithinTab1
+            CardValue = v04
+            NextCheck = 5
+            GoTo StoreValue
         End If
-ImStillInside4:
+Check05:
         If v05 <> 0 And v08 = 0 And v09 = 0 Then
-            CardNum = v05
-            FirstTime = 6
-            GoTo BelongWithinTab1
+            CardValue = v05
+            NextCheck = 6
+            GoTo StoreValue
         End If
-ImStillInside5:
+Check06:
         If v06 <> 0 And v09 = 0 And v10 = 0 Then
-            CardNum = v06
-            FirstTime = 7
-            GoTo BelongWithinTab1
+            CardValue = v06
+            NextCheck = 7
+            GoTo StoreValue
         End If
-ImStillInside6:
+Check07:
         If v07 <> 0 And v11 = 0 Then
-            CardNum = v07
-            FirstTime = 8
-            GoTo BelongWithinTab1
+            CardValue = v07
+            NextCheck = 8
+            GoTo StoreValue
         End If
-ImStillInside7:
+Check08:
         ' v08, v09 and v19 through v23 need no other slot to be zero.
         If v08 <> 0 Then
-            CardNum = v08
-            FirstTime = 9
-            GoTo BelongWithinTab1
+            CardValue = v08
+            NextCheck = 9
+            GoTo StoreValue
         End If
-ImStillInside8:
+Check09:
         If v09 <> 0 Then
-            CardNum = v09
-            FirstTime = 10
-            GoTo BelongWithinTab1
+            CardValue = v09
+            NextCheck = 10
+            GoTo StoreValue
         End If
-ImStillInside9:
+Check10:
         If v10 <> 0 And v12 = 0 Then
-            CardNum = v10
-            FirstTime = 11
-            GoTo BelongWithinTab1
+            CardValue = v10
+            NextCheck = 11
+            GoTo StoreValue
         End If
-ImStillInside10:
+Check11:
         If v11 <> 0 And v13 = 0 And v14 = 0 Then
-            CardNum = v11
-            FirstTime = 12
-            GoTo BelongWithinTab1
+            CardValue = v11
+            NextCheck = 12
+            GoTo StoreValue
         End If
-ImStillInside11:
+Check12:
         If v12 <> 0 And v15 = 0 And v16 = 0 Then
-            CardNum = v12
-            FirstTime = 13
-            GoTo BelongWithinTab1
+            CardValue = v12
+            NextCheck = 13
+            GoTo StoreValue
         End If
-ImStillInside12:
+Check13:
         If v13 <> 0 And v17 = 0 Then
-            CardNum = v13
-            FirstTime = 14
-            GoTo BelongWithinTab1
+            CardValue = v13
+            NextCheck = 14
+            GoTo StoreValue
         End If
-ImStillInside13:
+Check14:
         If v14 <> 0 And v17 = 0 Then
-            CardNum = v14
-            FirstTime = 15
-            GoTo BelongWithinTab1
+            CardValue = v14
+            NextCheck = 15
+            GoTo StoreValue
         End If
-ImStillInside14:
+Check15:
         If v15 <> 0 And v18 = 0 Then
-            CardNum = v15
-            FirstTime = 16
-            GoTo BelongWithinTab1
+            CardValue = v15
+            NextCheck = 16
+            GoTo StoreValue
         End If
-ImStillInside15:
+Check16:
         If v16 <> 0 And v18 = 0 Then
-            CardNum = v16
-            FirstTime = 17
-            GoTo BelongWithinTab1
+            CardValue = v16
+            NextCheck = 17
+            GoTo StoreValue
         End If
-ImStillInside16:
+Check17:
         If v17 <> 0 And v19 = 0 And v20 = 0 Then
-            CardNum = v17
-            FirstTime = 18
-            GoTo BelongWithinTab1
+            CardValue = v17
+            NextCheck = 18
+            GoTo StoreValue
         End If
-ImStillInside17:
+Check18:
         If v18 <> 0 And v21 = 0 And v22 = 0 Then
-            CardNum = v18
-            FirstTime = 19
-            GoTo BelongWithinTab1
+            CardValue = v18
+            NextCheck = 19
+            GoTo StoreValue
         End If
-ImStillInside18:
+Check19:
         If v19 <> 0 Then
-            CardNum = v19
-            FirstTime = 20
-            GoTo BelongWithinTab1
+            CardValue = v19
+            NextCheck = 20
+            GoTo StoreValue
         End If
-ImStillInside19:
+Check20:
         If v20 <> 0 Then
-            CardNum = v20
-            FirstTime = 21
-            GoTo BelongWithinTab1
+            CardValue = v20
+            NextCheck = 21
+            GoTo StoreValue
         End If
-ImStillInside20:
+Check21:
         If v21 <> 0 Then
-            CardNum = v21
-            FirstTime = 22
-            GoTo BelongWithinTab1
+            CardValue = v21
+            NextCheck = 22
+            GoTo StoreValue
         End If
-ImStillInside21:
+Check22:
         If v22 <> 0 Then
-            CardNum = v22
-            FirstTime = 23
-            GoTo BelongWithinTab1
+            CardValue = v22
+            NextCheck = 23
+            GoTo StoreValue
         End If
-ImStillInside22:
+Check23:
         ' v23 is set in TurnOverNewUpCard from vTemp, so the card turned there takes part in the
         ' pairing too.
         If v23 <> 0 Then
-            CardNum = v23
-            FirstTime = 24
-            GoTo BelongWithinTab1
+            CardValue = v23
+            NextCheck = 24
+            GoTo StoreValue
         End If
-ImStillInside22A:
+Check24:
         ' With zero or one value no pair can exist, so those cases fall through and the game ends.
         ' Both orders of every pair are tested, which amounts to testing the absolute difference.
         ' For example, Num1 = 4, Num2 = 9 and TypeGame = 5 exits on Num2 - Num1. A value is never
@@ -649,78 +649,78 @@ ImStillInside22A:
         GameHasFinished()
         Exit Sub
 
-BelongWithinTab1:
+StoreValue:
 
         ' Values go into Num1 through Num7 in the order the checks fire.
         LookAtNums = LookAtNums + 1
 
         Select Case LookAtNums
             Case 1
-                Num1 = CardNum
+                Num1 = CardValue
             Case 2
-                Num2 = CardNum
+                Num2 = CardValue
             Case 3
-                Num3 = CardNum
+                Num3 = CardValue
             Case 4
-                Num4 = CardNum
+                Num4 = CardValue
             Case 5
-                Num5 = CardNum
+                Num5 = CardValue
             Case 6
-                Num6 = CardNum
+                Num6 = CardValue
             Case 7
-                Num7 = CardNum
+                Num7 = CardValue
         End Select
 
-        ' This is the return jump. Each case must match the FirstTime set by its check, or the
+        ' This is the return jump. Each case must match the NextCheck set by its check, or the
         ' scan resumes at the wrong slot and skips or repeats checks. A value of 24 leads on to
         ' the pair test.
-        Select Case FirstTime
+        Select Case NextCheck
             Case 2
-                GoTo ImStillInside1
+                GoTo Check02
             Case 3
-                GoTo ImStillInside2
+                GoTo Check03
             Case 4
-                GoTo ImStillInside3
+                GoTo Check04
             Case 5
-                GoTo ImStillInside4
+                GoTo Check05
             Case 6
-                GoTo ImStillInside5
+                GoTo Check06
             Case 7
-                GoTo ImStillInside6
+                GoTo Check07
             Case 8
-                GoTo ImStillInside7
+                GoTo Check08
             Case 9
-                GoTo ImStillInside8
+                GoTo Check09
             Case 10
-                GoTo ImStillInside9
+                GoTo Check10
             Case 11
-                GoTo ImStillInside10
+                GoTo Check11
             Case 12
-                GoTo ImStillInside11
+                GoTo Check12
             Case 13
-                GoTo ImStillInside12
+                GoTo Check13
             Case 14
-                GoTo ImStillInside13
+                GoTo Check14
             Case 15
-                GoTo ImStillInside14
+                GoTo Check15
             Case 16
-                GoTo ImStillInside15
+                GoTo Check16
             Case 17
-                GoTo ImStillInside16
+                GoTo Check17
             Case 18
-                GoTo ImStillInside17
+                GoTo Check18
             Case 19
-                GoTo ImStillInside18
+                GoTo Check19
             Case 20
-                GoTo ImStillInside19
+                GoTo Check20
             Case 21
-                GoTo ImStillInside20
+                GoTo Check21
             Case 22
-                GoTo ImStillInside21
+                GoTo Check22
             Case 23
-                GoTo ImStillInside22
+                GoTo Check23
             Case 24
-                GoTo ImStillInside22A
+                GoTo Check24
         End Select
 
     End Sub

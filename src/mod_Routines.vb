@@ -5,30 +5,30 @@ Partial Module mod_Routines
     ''' and DisplayHeight, which the two layout routines use to place the window.
     ''' </summary>
     Sub CheckDisplayWidth()
-        Dim DisplayTypeA As Short
+        Dim EqualsCount As Short
 
-        DisplayTypeA = 0
+        EqualsCount = 0
         Dim ScreenInfo As Screen
         ScreenInfo = Screen.AllScreens(0)
         ' Rectangle.ToString gives "{X=0,Y=0,Width=1280,Height=1024}", so the width follows the
         ' third "=" and the height follows the fourth.
         strTemp = ScreenInfo.Bounds.ToString()
         J = Len(strTemp)
-        Dim strXX As String
+        Dim strHeightChar As String
         Dim strDimH As String
         Dim strDimW As String
         For I = 1 To J
             strChar = Mid(strTemp, I, 1)
             ' The count is tested before this character's "=" is counted, so the "=" itself is
             ' never copied. Only the characters after it are kept, up to the next comma.
-            If DisplayTypeA = 3 Then
+            If EqualsCount = 3 Then
                 If strChar = "," Then
                     Exit For
                 End If
                 strDimW = strDimW & strChar
             End If
             If strChar = "=" Then
-                DisplayTypeA = DisplayTypeA + 1
+                EqualsCount = EqualsCount + 1
             End If
         Next
 
@@ -36,19 +36,19 @@ Partial Module mod_Routines
         ' nothing is collected.
         DisplayWidth = strDimW
 
-        DisplayTypeA = 0
+        EqualsCount = 0
         For I = 1 To J
-            strXX = Mid(strTemp, I, 1)
+            strHeightChar = Mid(strTemp, I, 1)
             ' The height runs from the fourth "=" to the closing brace. With the example bounds
             ' that is "1024".
-            If DisplayTypeA = 4 Then
-                If strXX = "}" Then
+            If EqualsCount = 4 Then
+                If strHeightChar = "}" Then
                     Exit For
                 End If
-                strDimH = strDimH & strXX
+                strDimH = strDimH & strHeightChar
             End If
-            If strXX = "=" Then
-                DisplayTypeA = DisplayTypeA + 1
+            If strHeightChar = "=" Then
+                EqualsCount = EqualsCount + 1
             End If
         Next
 
@@ -147,8 +147,8 @@ Partial Module mod_Routines
     ''' example card 1 at (353,12) becomes (465,132).
     ''' </summary>
     Sub Screen_1024x768()
-        Dim C1 As Short
-        Dim C2 As Short
+        Dim XX As Short
+        Dim YY As Short
 
         ' On the first call during start-up, the "already set" check and the early resize are
         ' skipped. The size is still set further down.
@@ -228,11 +228,11 @@ Partial Module mod_Routines
         If DisplayWidth = 1024 Then
             MainForm.Location = New Point(0, 0)
         ElseIf DisplayWidth > 1024 Then
-            ' For 1280 x 1024: C1 = 128 and C2 = 128 * 0.6 = 76.8, stored as 77. When the width is
+            ' For 1280 x 1024: XX = 128 and YY = 128 * 0.6 = 76.8, stored as 77. When the width is
             ' under 1024, the location is not changed.
-            C1 = (DisplayWidth - 1024) / 2
-            C2 = ((DisplayHeight - 768) / 2) * 0.6
-            MainForm.Location = New Point(C1, C2)
+            XX = (DisplayWidth - 1024) / 2
+            YY = ((DisplayHeight - 768) / 2) * 0.6
+            MainForm.Location = New Point(XX, YY)
         End If
 
     End Sub
@@ -242,37 +242,37 @@ Partial Module mod_Routines
     ''' pair is passed on for removal.
     ''' </summary>
     Sub CkHiLiteOnCards()
-        Dim YY As Short
+        Dim PickedCards As Short
 
         ' After the game ends, the selection is ignored and no message is shown.
         If LastAction = "GameOver" Then Exit Sub
 
-        YY = 0
-        If Pk01 = True Then YY = YY + 1
-        If Pk02 = True Then YY = YY + 1
-        If Pk03 = True Then YY = YY + 1
-        If Pk04 = True Then YY = YY + 1
-        If Pk05 = True Then YY = YY + 1
-        If Pk06 = True Then YY = YY + 1
-        If Pk07 = True Then YY = YY + 1
-        If Pk08 = True Then YY = YY + 1
-        If Pk09 = True Then YY = YY + 1
-        If Pk10 = True Then YY = YY + 1
-        If Pk11 = True Then YY = YY + 1
-        If Pk12 = True Then YY = YY + 1
-        If Pk13 = True Then YY = YY + 1
-        If Pk14 = True Then YY = YY + 1
-        If Pk15 = True Then YY = YY + 1
-        If Pk16 = True Then YY = YY + 1
-        If Pk17 = True Then YY = YY + 1
-        If Pk18 = True Then YY = YY + 1
-        If Pk19 = True Then YY = YY + 1
-        If Pk20 = True Then YY = YY + 1
-        If Pk21 = True Then YY = YY + 1
-        If Pk22 = True Then YY = YY + 1
-        If Pk23 = True Then YY = YY + 1
+        PickedCards = 0
+        If Pk01 = True Then PickedCards = PickedCards + 1
+        If Pk02 = True Then PickedCards = PickedCards + 1
+        If Pk03 = True Then PickedCards = PickedCards + 1
+        If Pk04 = True Then PickedCards = PickedCards + 1
+        If Pk05 = True Then PickedCards = PickedCards + 1
+        If Pk06 = True Then PickedCards = PickedCards + 1
+        If Pk07 = True Then PickedCards = PickedCards + 1
+        If Pk08 = True Then PickedCards = PickedCards + 1
+        If Pk09 = True Then PickedCards = PickedCards + 1
+        If Pk10 = True Then PickedCards = PickedCards + 1
+        If Pk11 = True Then PickedCards = PickedCards + 1
+        If Pk12 = True Then PickedCards = PickedCards + 1
+        If Pk13 = True Then PickedCards = PickedCards + 1
+        If Pk14 = True Then PickedCards = PickedCards + 1
+        If Pk15 = True Then PickedCards = PickedCards + 1
+        If Pk16 = True Then PickedCards = PickedCards + 1
+        If Pk17 = True Then PickedCards = PickedCards + 1
+        If Pk18 = True Then PickedCards = PickedCards + 1
+        If Pk19 = True Then PickedCards = PickedCards + 1
+        If Pk20 = True Then PickedCards = PickedCards + 1
+        If Pk21 = True Then PickedCards = PickedCards + 1
+        If Pk22 = True Then PickedCards = PickedCards + 1
+        If Pk23 = True Then PickedCards = PickedCards + 1
 
-        Select Case YY
+        Select Case PickedCards
             Case 0
                 MsgBox("You have not selected any cards. Please try again. ", , "Game Alert!")
             Case 1
