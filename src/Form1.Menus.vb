@@ -464,7 +464,7 @@ Partial Public Class Form1
             WAV_FileName = "harp.wav" 'Reg Loc 98
             PlayWAVfile()
         Else
-            MsgBox("Unable to play since you have the sound turned off. ", 0, "No Sound")
+            MsgBox("Unable to play since you have the sound turned off. ", MsgBoxStyle.OkOnly, "No Sound")
             Exit Sub
         End If
 

@@ -66,7 +66,7 @@ Partial Public Class Form1
         ' The label keeps its designer text unless PlayersName is True.
         If PlayersName = AreYouSure Then lbl_PlayersName.Text = GameName
 
-        lbl_Difficulty.Text = "Diff = " & CType(TypeGame, String)
+        lbl_Difficulty.Text = "Diff = " & TypeGame
         If GameAid = AreYouSure Then
             lbl_GameAid.Text = "Aid = On"
         Else
@@ -153,7 +153,7 @@ Partial Public Class Form1
             ' wording. The check is against the string "1", so strTemp must stay a string.
             strTemp = CStr(22 - CdOff)
             Select Case strTemp
-                Case CStr(1) : strTemp1 = " card is"
+                Case "1" : strTemp1 = " card is"
                 Case Else : strTemp1 = " cards are"
             End Select
             Select Case DeckNum
@@ -163,7 +163,7 @@ Partial Public Class Form1
                 Case 1 : strTemp2 = " card is still remaining in the deck. "
                 Case Else : strTemp2 = " cards are still remaining in the deck. "
             End Select
-            MsgBox(strTemp & strTemp1 & " still in play and" & NL & DeckNum & strTemp2, CType(MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, MsgBoxStyle), "Surrender Accepted!")
+            MsgBox(strTemp & strTemp1 & " still in play and" & NL & DeckNum & strTemp2, MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, "Surrender Accepted!")
             MenuRefresh()
             NewGameResetVariables()
             DealCards()
